@@ -111,7 +111,8 @@ Partial Public Class CMFform
 
         Next n   ' Initial Wire Gauge
 
-        CoreIDmin = Ferrite(2, CoreSize) - 0.015
+        CoreIDmin = Ferrite(3, CoreSize) - 0.015
+        intWire = 0
 
         ' Move to thinner wire until the winding fits the core, and set intWire so the warning
         ' below is shown.
@@ -237,7 +238,7 @@ Partial Public Class CMFform
 		
 		' main pad
 		
-		PcuLoss = 1000 * I * I * DCr
+		PcuLoss = 2000 * I * I * DCr
 		
 		' Two flat end faces plus the outer cylinder, times 6.4516 for the square-inch to
 		' square-centimetre conversion.
