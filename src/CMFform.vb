@@ -30,7 +30,7 @@ Imports Microsoft.VisualBasic
 	Private FreqIn As Single
 	Private FreqOut As String
 
-	Private PrintTopic As Short
+	Private PrintTopic As Short = 3
 	Private Perm As Short
 	Private PermCount As Short
 	Private CD As Single
