@@ -13,8 +13,9 @@ Partial Public Class CMFform
     'Defined by the PFC program
 
     Public Sub mnuIndex_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuIndex.Click
-        ' The help file has to sit in the same folder as the executable.
-        System.Windows.Forms.Help.ShowHelpIndex(Me, Application.StartupPath & "\CMF.chm")
+        ' The help file has to sit in the same folder as the executable. Mono's ShowHelpIndex does
+        ' nothing, so the viewer is started on the file, whose index it shows on a tab of its own.
+        System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & "\CMF.chm")
     End Sub
 
     Private Sub OD_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OD.TextChanged
