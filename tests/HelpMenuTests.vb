@@ -33,7 +33,7 @@ Public Class HelpMenuTests
         ' The file beside the program holds the topic, the contents and the index.
         Dim beside As String = Path.Combine(Path.GetDirectoryName(New Uri(GetType(Global.Cmf.CMFform).Assembly.CodeBase).LocalPath), "CMF.chm")
         Run("extract_chmLib", """" & beside & """ """ & Path.Combine(folder, "chm") & """")
-        Assert.Contains("the line current flowing through each winding", File.ReadAllText(Path.Combine(folder, "chm", "cmf.htm")))
+        Assert.Contains("the line current flowing through each winding", File.ReadAllText(Path.Combine(folder, "chm", "cmf.html")))
         Assert.Contains("Design outputs", File.ReadAllText(Path.Combine(folder, "chm", "CMF.hhc")))
         Assert.Contains("Turns per Side", File.ReadAllText(Path.Combine(folder, "chm", "CMF.hhk")))
     End Sub
