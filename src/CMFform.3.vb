@@ -227,9 +227,9 @@ Partial Public Class CMFform
 		End If
 
 		PcuLoss = CSng(2000 * I * I * DCr)
-		' Top and bottom area is 2πr², side area is π·OD·H. The factor 6.4516 converts square
-		' inches to square centimetres.
-		Surface = CSng(((6.28 * (WoundOD / 2) ^ 2) + (3.14 * WoundOD * WoundHT)) * 6.4516)
+		' Top and bottom area is 2πr², side area is π·OD·H. Dividing by Conv squared gives square
+		' inches in either unit mode, and the factor 6.4516 converts them to square centimetres.
+		Surface = CSng(((6.28 * (WoundOD / 2) ^ 2) + (3.14 * WoundOD * WoundHT)) * 6.4516 / Conv ^ 2)
 		Trise = CSng(((PcuLoss / Surface) ^ 0.833))
 		txtTrise.Text = VB6.Format(Trise, "###0.0")
 

@@ -240,9 +240,9 @@ Partial Public Class CMFform
 		
 		PcuLoss = 2000 * I * I * DCr
 		
-		' Two flat end faces plus the outer cylinder, times 6.4516 for the square-inch to
-		' square-centimetre conversion.
-		Surface = (6.28 * ((WoundOD / 2) ^ 2) + 3.14 * WoundOD * WoundHT) * 6.4516
+		' Two flat end faces plus the outer cylinder, in square inches in either unit mode through
+		' Conv, times 6.4516 for the square-inch to square-centimetre conversion.
+		Surface = (6.28 * ((WoundOD / 2) ^ 2) + 3.14 * WoundOD * WoundHT) * 6.4516 / Conv ^ 2
 		
 		Trise = (PcuLoss / Surface) ^ 0.833
 		

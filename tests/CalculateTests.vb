@@ -59,8 +59,9 @@ Public Class CalculateTests
         Ui.Run(
             Sub(f, u)
                 f.Metric.Checked = True
-                Assert.Equal({"29.0 mm", "19.0 mm", "15.2 mm", "32.5 mm", "15.5 mm", "18.8 mm", "68.6 cm", "ZJ-42915-TC"},
-                             {f.OD.Text, f.ID.Text, f.HT.Text, f.txtWoundOD.Text, f.txtWoundID.Text, f.txtWoundHt.Text, f.WireLength.Text, f.txtPN.Text})
+                ' The temperature rise is the same as in inches.
+                Assert.Equal({"29.0 mm", "19.0 mm", "15.2 mm", "32.5 mm", "15.5 mm", "18.8 mm", "68.6 cm", "ZJ-42915-TC", "8.3"},
+                             {f.OD.Text, f.ID.Text, f.HT.Text, f.txtWoundOD.Text, f.txtWoundID.Text, f.txtWoundHt.Text, f.WireLength.Text, f.txtPN.Text, f.txtTrise.Text})
                 f.English.Checked = True
                 Assert.Equal({"1.142 in.", "0.748 in.", "0.600 in.", "1.280 in.", "0.610 in.", "0.738 in.", "27 in."},
                              {f.OD.Text, f.ID.Text, f.HT.Text, f.txtWoundOD.Text, f.txtWoundID.Text, f.txtWoundHt.Text, f.WireLength.Text})
