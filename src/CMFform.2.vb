@@ -52,21 +52,22 @@ Partial Public Class CMFform
 
         'Input Errors MainInput is Impedance or Inductance or Voltage
         If InductanceInput.Checked = True Then
-            ' The numeric loop must run before the sign loop, because comparing the Text to 0
-            ' converts it to a number. Non-numeric text would throw InvalidCastException there.
+            ' Comparing the Text to 0 converts it to a number, which throws InvalidCastException
+            ' on non-numeric text, so each sign loop tests IsNumeric first: its prompt can return
+            ' text, or an empty string on Cancel, too.
             Do While Not IsNumeric(MainInput.Text)
                 MainInput.Text = (InputBox("Inductance field requires a numeric entry." & vbCr & vbCr & "Please enter a value for Inductance.", "Invalid Entry", "1"))
             Loop
             ' The sign check compares converted text with late binding, so it relies on Option
             ' Strict being off.
-            Do While MainInput.Text < 0
+            Do While Not IsNumeric(MainInput.Text) OrElse MainInput.Text < 0
                 MainInput.Text = (InputBox("Inductance field requires a numeric entry greater than zero." & vbCr & vbCr & "Please enter a value for Indcutance.", "Invalid Entry", "1"))
             Loop
         ElseIf VoltageInput.Checked = True Then
             Do While Not IsNumeric(MainInput.Text)
                 MainInput.Text = (InputBox("Voltage field requires a numeric entry." & vbCr & vbCr & "Please enter a value for Voltage.", "Invalid Entry", "117"))
             Loop
-            Do While MainInput.Text < 0
+            Do While Not IsNumeric(MainInput.Text) OrElse MainInput.Text < 0
                 MainInput.Text = (InputBox("Voltage field requires a numeric entry greater than zero." & vbCr & vbCr & "Please enter a value for Voltage.", "Invalid Entry", "117"))
             Loop
         Else
@@ -75,7 +76,7 @@ Partial Public Class CMFform
             Do While Not IsNumeric(MainInput.Text)
                 MainInput.Text = (InputBox("Impedance field requires a numeric entry." & vbCr & vbCr & "Please enter a value for Impedance.", "Invalid Entry", "50"))
             Loop
-            Do While MainInput.Text < 0
+            Do While Not IsNumeric(MainInput.Text) OrElse MainInput.Text < 0
                 MainInput.Text = (InputBox("Impedance field requires a numeric entry greater than zero." & vbCr & vbCr & "Please enter a value for Impedance.", "Invalid Entry", "50"))
             Loop
         End If
@@ -83,7 +84,7 @@ Partial Public Class CMFform
         Do While Not IsNumeric(Current.Text)
             Current.Text = (InputBox("Current field requires a numeric entry." & vbCr & vbCr & "Please enter a value for Current.", "Invalid Entry", "10"))
         Loop
-        Do While Current.Text < 0
+        Do While Not IsNumeric(Current.Text) OrElse Current.Text < 0
             Current.Text = (InputBox("Current field requires a numeric entry greater than zero." & vbCr & vbCr & "Please enter a value for Current.", "Invalid Entry", "10"))
         Loop
         'Input Errors Second Input is Cutoff Frequency
@@ -93,7 +94,7 @@ Partial Public Class CMFform
                 ' gives 100000, which passes both loops.
                 SecondInput.Text = (InputBox("Cutoff Frequency field requires a numeric entry." & vbCr & vbCr & "Please enter a value for Cutoff Frequency.", "Invalid Entry", "100000"))
             Loop
-            Do While SecondInput.Text < 0
+            Do While Not IsNumeric(SecondInput.Text) OrElse SecondInput.Text < 0
                 SecondInput.Text = (InputBox("Cutoff Frequency field requires a numeric entry greater than zero." & vbCr & vbCr & "Please enter a value for Cutoff Frequency.", "Invalid Entry", "100000"))
             Loop
         End If
@@ -101,7 +102,7 @@ Partial Public Class CMFform
         Do While Not IsNumeric(txtCD.Text)
             txtCD.Text = (InputBox("Current Density field requires a numeric entry." & vbCr & vbCr & "Please enter a value for Current Density.", "Invalid Entry", "400"))
         Loop
-        Do While txtCD.Text < 0
+        Do While Not IsNumeric(txtCD.Text) OrElse txtCD.Text < 0
             txtCD.Text = (InputBox("Current Density field requires a numeric entry greater than zero." & vbCr & vbCr & "Please enter a value for Current Density.", "Invalid Entry", "400"))
         Loop
     End Sub

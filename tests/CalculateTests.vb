@@ -109,6 +109,7 @@ Public Class CalculateTests
                 f.Current.Text = "-3"
                 u.Answer("x")
                 u.Answer("2")
+                u.Answer(Nothing, "Cancel")
                 u.Answer("4")
                 f.CalculateButton.PerformClick()
                 Assert.Equal({"2", "4"}, {f.MainInput.Text, f.Current.Text})
@@ -116,7 +117,7 @@ Public Class CalculateTests
                 Assert.Equal({"ZJ-43610-TC", "2.337", "21", "2", "17"},
                              {f.txtPN.Text, f.AreaProduct.Text, f.Turns.Text, f.Inductance.Text, f.WireSize.Text})
             End Sub)
-        Assert.Equal({"Inductance field requires a numeric entry.", "Inductance field requires a numeric entry.", "Current field requires a numeric entry greater than zero."},
+        Assert.Equal({"Inductance field requires a numeric entry.", "Inductance field requires a numeric entry.", "Current field requires a numeric entry greater than zero.", "Current field requires a numeric entry greater than zero."},
                      ui.Seen.Skip(1).Select(Function(s) s.Split(vbLf(0))(1).Split(vbCr(0))(0)).ToArray())
     End Sub
 End Class
