@@ -63,6 +63,7 @@ Partial Public Class CMFform
 			L = CSng(MainInput.Text)
 			LI = L * I
 			Z = 50
+			V = Z * I
 			F = CSng("")
 		ElseIf VoltageInput.Checked = True Then
 			Z = V / I

@@ -43,6 +43,7 @@ Partial Public Class CMFform
 			L = CSng(MainInput.Text)
 			LI = L * I
 			Z = 50
+			V = Z * I
 			F = CSng("")
 		Else
 			If VoltageInput.Checked = True Then

@@ -1,7 +1,7 @@
 ''' <summary>Select Core from List: the list of cores, and the design on the one picked.</summary>
 Public Class SelectCoreTests
     Private Shared Function Outputs(ByVal f As Global.Cmf.CMFform) As String()
-        Return {f.txtPN.Text, f.Turns.Text, f.WireSize.Text, f.WireLength.Text, f.DCres.Text, f.txtWoundOD.Text, f.txtHeader.Text, f.txtTrise.Text, f.txtDiffL.Text}
+        Return {f.txtPN.Text, f.Turns.Text, f.WireSize.Text, f.WireLength.Text, f.DCres.Text, f.txtWoundOD.Text, f.txtHeader.Text, f.txtTrise.Text, f.txtDiffL.Text, f.FrequencyOutput.Text}
     End Function
 
     <Fact>
@@ -9,7 +9,8 @@ Public Class SelectCoreTests
         Ui.Run(
             Sub(f, u)
                 Dim calculated As String() = Outputs(f)
-                Assert.Equal({"ZJ-42915-TC", "12", "16", "8.3"}, {calculated(0), calculated(1), calculated(2), calculated(7)})
+                ' In Inductance mode the cutoff is where 50 ohms meets the inductance: 50000 / (6.28 * 0.92837).
+                Assert.Equal({"ZJ-42915-TC", "12", "16", "8.3", "8576 Hz"}, {calculated(0), calculated(1), calculated(2), calculated(7), calculated(9)})
                 f.cmdSelCore.PerformClick()
                 Assert.Equal(26, f.lstCores.Items.Count)
                 Assert.Equal("ZJ-41003-TC (OD = 0.375)", f.lstCores.Items(0))
