@@ -437,7 +437,7 @@ Partial Public Class CMFform
 		Dim temp3 As String = ""
 		
 		' While intLoaded is 1, the option-button handlers do not recalculate or overwrite inputs
-		' as the saved values are applied. It is cleared on success and on error.
+		' as the saved values are applied. It is cleared on success, on Cancel and on error.
 		intLoaded = 1
 		On Error GoTo lblerrOpen
 		cmnDialog1Open.Filter = "All Files (*.*)|*.*|CMN Inductor Files (*.cmf)|*.cmf"
@@ -445,7 +445,8 @@ Partial Public Class CMFform
 		rtn = 2
 		cmnDialog1Open.FilterIndex = rtn
 		cmnDialog1Save.FilterIndex = rtn
-		cmnDialog1Open.ShowDialog()
+		' Cancel leaves before any file is read, so the design on the form stays as it is.
+		If cmnDialog1Open.ShowDialog() <> DialogResult.OK Then intLoaded = 0 : Exit Sub
 		cmnDialog1Save.FileName = cmnDialog1Open.FileName
 		
 		' Field order must match the saved file: mode, current density, material letter, main
@@ -500,6 +501,8 @@ Partial Public Class CMFform
 
 lblerrOpen:
         intLoaded = 0
+        MsgBox("The design could not be opened." & Chr(13) & Err.Description, MsgBoxStyle.OkOnly, "Warning")
+        FileClose(2)
 
 		
 	End Sub

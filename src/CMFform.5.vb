@@ -164,6 +164,8 @@ Partial Public Class CMFform
         FileClose(2)
         Exit Sub
 ErrHandler:
+        MsgBox("The design could not be saved." & Chr(13) & Err.Description, MsgBoxStyle.OkOnly, "Warning")
+        FileClose(2)
     End Sub
     Private Sub Turns_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Turns.TextChanged
         If IsInitializing Then

@@ -53,6 +53,8 @@ Public Class Ui
         Busy = True
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso Handled.Add(f) Then
+                ' A file dialog shows the same form each time it opens, maybe before the next tick.
+                AddHandler f.VisibleChanged, Sub(o, a) Handled.Remove(f)
                 Seen.Add(f.Text & vbLf & Message(f))
                 If Answers.Count > 0 Then Answers.Dequeue()(f) Else Fill(f, Nothing, "OK")
                 Exit For
@@ -73,7 +75,7 @@ Public Class Ui
 
     Private Shared Sub Fill(ByVal f As Form, ByVal text As String, ByVal button As String)
         If text IsNot Nothing Then
-            All(f).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)).Text = text
+            All(f).First(Function(c) c.Visible AndAlso (TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))).Text = text
         End If
         CType(All(f).First(Function(c) TypeOf c Is Button AndAlso c.Text.Replace("&", "") = button), Button).PerformClick()
     End Sub
