@@ -28,7 +28,7 @@ Friend Class SaveDesign
         Dim StagesStatus As String = ""
         Dim RawDataFileName_Renamed As String
         Dim StageCount As String = ""
-        ' Any failing step beeps and then resumes at the next line, so later steps still run.
+        ' A failing step beeps and says so, and the form stays open for another name.
         On Error GoTo ErrorHandler
         If SelectFlag = FILEFLAG Then
             CurrentFileName = CStr(File1.FileName)
@@ -46,6 +46,8 @@ Friend Class SaveDesign
         ElseIf SelectFlag = DIRFLAG Then
             Me.Dir1.Path = Me.Dir1.DirList(Me.Dir1.DirListIndex)
             Me.Dir1_Change(Me.Dir1, New System.EventArgs())
+            ' OK on a folder opens it: the file name is given there.
+            Exit Sub
         End If
         ' The path ends in "\" only at a drive root, e.g. "C:\" plus "a.cmf" gives "C:\a.cmf" with
         ' no doubled separator.
@@ -75,7 +77,9 @@ WriteFile:
         Exit Sub
 ErrorHandler:
         Beep()
-        Resume Next
+        MsgBox("The file could not be saved." & Chr(13) & Err.Description, MsgBoxStyle.OkOnly, "Warning")
+        FileClose(1)
+        FullPath.Text = ""
     End Sub
 	
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click

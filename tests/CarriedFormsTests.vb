@@ -43,11 +43,20 @@ Public Class CarriedFormsTests
                 save.Dir1.Path = folder
                 Assert.Contains(save.Dir1.Items.Cast(Of String), Function(s) s.Trim() = "inner")
                 Assert.Equal({"old.cmf"}, save.File1.Items.Cast(Of String).ToArray())
+                ' OK on a folder opens it, and a file that can't be written is told of: the form stays.
+                save.Dir1.SelectedIndex = save.Dir1.Items.Cast(Of String).ToList().FindIndex(Function(s) s.Trim() = "inner")
+                save.Command1.PerformClick()
+                Assert.Equal(Path.Combine(folder, "inner"), save.Dir1.Path)
+                Assert.Single(u.Seen) ' the disclaimer alone
+                save.Text1.Text = "missing\new.cmf"
+                save.Command1.PerformClick()
+                Assert.True(save.Visible)
+                Assert.StartsWith("Warning" & vbLf & "The file could not be saved.", u.Seen.Last())
                 save.Text1.Text = "new.cmf"
                 save.InfoBox.Text = "a note"
                 save.Command1.PerformClick()
             End Sub)
-        Dim lines As String() = File.ReadAllLines(Path.Combine(folder, "new.cmf"))
+        Dim lines As String() = File.ReadAllLines(Path.Combine(folder, "inner", "new.cmf"))
         Assert.Equal(DateAndTime.DateString, lines(0))
         Assert.Equal("a note", lines(1))
         Assert.Equal(8, lines.Length)
