@@ -65,7 +65,7 @@ Partial Public Class CMFform
         e.Graphics.DrawString("   Permeability:", Font9, Brushes.Black, 120, 240)
         e.Graphics.DrawString(CStr(Perm), Font9, Brushes.Black, 295, 240)
         e.Graphics.DrawString("   Current Density:", Font9, Brushes.Black, 120, 260)
-        e.Graphics.DrawString(CD & " Ohms", Font9, Brushes.Black, 295, 260)
+        e.Graphics.DrawString(CD & " A/sq cm", Font9, Brushes.Black, 295, 260)
 
         e.Graphics.DrawString("Program Output Parameters", Font8, Brushes.Black, 120, 300)
         e.Graphics.DrawString("   Core Number:", Font9, Brushes.Black, 120, 320)
@@ -117,6 +117,8 @@ Partial Public Class CMFform
         e.Graphics.DrawString(AL.Text & " mh/1000 turns", Font9, Brushes.Black, 295, 700)
         e.Graphics.DrawString("   Core Area Product:", Font9, Brushes.Black, 120, 720)
         e.Graphics.DrawString(FAP.Text & " cm4", Font9, Brushes.Black, 295, 720)
+        Font8.Dispose()
+        Font9.Dispose()
     End Sub
     Public Sub PrintButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
         Dim PrintDialogPrinter As New PrintDialog
