@@ -98,10 +98,10 @@ Partial Public Class CMFform
 			If Ferrite(10, CoreSize) >= AP Then Exit Do 'Exit loop when area of inductor higher than required
 			CoreSize = CoreSize + 1
 		Loop 
-		' MsgBox returns 1 (OK) only when the too-large warning was shown. That value skips
+		' MsgBox returns OK only when the too-large warning was shown. That value skips
 		' straight to clearing the outputs.
 		Select Case WordErr
-			Case 1
+			Case MsgBoxResult.Ok
 				GoTo edbail
 			Case Else
 		End Select
@@ -141,7 +141,7 @@ Partial Public Class CMFform
 		FAP.Text = CStr(Ferrite(10, CoreSize))
 
 		' For example, L=1 and AL=4000 give √250 = 15.8, which rounds to 16 turns.
-		Inml = CDbl(System.Math.Sqrt((L / AITemp) * 1000000))
+		Inml = System.Math.Sqrt((L / AITemp) * 1000000)
 		Inml = Int(Inml + 0.5)
 		' For example, I=2 and CD=500 give −4.31·ln(0.007556) ≈ 21.
 		AWG = CShort((-4.31 * System.Math.Log(1.889 * I / CD)))
@@ -246,7 +246,7 @@ Partial Public Class CMFform
 		'* Error handling routine
 		'************************************************
 edbail:
-		If WordErr = 1 Then
+		If WordErr = MsgBoxResult.Ok Then
 			txtPN.Text = "Too Large"
 			OD.Text = ""
 			ID.Text = ""

@@ -323,8 +323,6 @@ Partial Public Class CMFform
 			
 			PermCount = 1
 			
-			Dim p As Object = "F"
-			
 			If intLoaded = 0 And lstCores.Visible = False Then CalculateButton_Click(CalculateButton, New System.EventArgs())
 			
 			PermLet = "F"
@@ -374,7 +372,6 @@ Partial Public Class CMFform
 		If IsInitializing Then Return
 		Dim eventSenderChecked As Boolean = eventSender.Checked
 		If eventSenderChecked Then
-			Dim CalcBasis As String = "Impedance"
 			lblMainInput.Text = "Impendance (Ohms)"
 			
 			If intLoaded = 0 Then MainInput.Text = CStr(50)
@@ -398,7 +395,6 @@ Partial Public Class CMFform
 		If IsInitializing Then Return
 		Dim eventSenderChecked As Boolean = eventSender.Checked
 		If eventSenderChecked Then
-			Dim CalcBasis As String = "Inductance"
 			lblMainInput.Text = "Inductance (mH)"
 			ToolTip1.SetToolTip(lblMainInput, "Desired inductance of each winding on core")
 			
@@ -419,8 +415,6 @@ Partial Public Class CMFform
 			
 			PermCount = 2
 			
-			Dim p As Object = "J"
-			
 			If intLoaded = 0 And lstCores.Visible = False Then CalculateButton_Click(CalculateButton, New System.EventArgs())
 			
 			PermLet = "J"
@@ -431,7 +425,6 @@ Partial Public Class CMFform
 	End Sub
 	
 	Public Sub LoadMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoadMnu.Click
-		Dim rtn As Integer
 		Dim temp1 As String = ""
 		Dim temp2 As String = ""
 		Dim temp3 As String = ""
@@ -442,9 +435,8 @@ Partial Public Class CMFform
 		On Error GoTo lblerrOpen
 		cmnDialog1Open.Filter = "All Files (*.*)|*.*|CMN Inductor Files (*.cmf)|*.cmf"
 		cmnDialog1Save.Filter = "All Files (*.*)|*.*|CMN Inductor Files (*.cmf)|*.cmf"
-		rtn = 2
-		cmnDialog1Open.FilterIndex = rtn
-		cmnDialog1Save.FilterIndex = rtn
+		cmnDialog1Open.FilterIndex = 2
+		cmnDialog1Save.FilterIndex = 2
 		' Cancel leaves before any file is read, so the design on the form stays as it is.
 		If cmnDialog1Open.ShowDialog() <> DialogResult.OK Then intLoaded = 0 : Exit Sub
 		cmnDialog1Save.FileName = cmnDialog1Open.FileName
@@ -473,11 +465,11 @@ Partial Public Class CMFform
 				Jmat.Checked = True
 		End Select
 		Input(2, temp1)
-		MainInput.Text = CStr(temp1)
+		MainInput.Text = temp1
 		Input(2, temp2)
-		Current.Text = CStr(temp2)
+		Current.Text = temp2
 		Input(2, temp3)
-		SecondInput.Text = CStr(temp3)
+		SecondInput.Text = temp3
 		Input(2, Conv)
 		If Conv = 1 Then
 			English.Checked = True
@@ -527,9 +519,7 @@ lblerrOpen:
 	End Sub
 	
 	Public Sub mnuContact_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuContact.Click
-		Dim Z As Integer
-		
-		Z = MsgBox("Contact CORELINE Applications Engineering and Sales at:" & Chr(13) & Chr(13) & "Phone: (555) 010-0142" & Chr(13) & "Fax:       (555) 010-0143" & Chr(13) & "Email:   support@coreline.example", MsgBoxStyle.OkOnly, "Contacting CoreLine")
+		MsgBox("Contact CORELINE Applications Engineering and Sales at:" & Chr(13) & Chr(13) & "Phone: (555) 010-0142" & Chr(13) & "Fax:       (555) 010-0143" & Chr(13) & "Email:   support@coreline.example", MsgBoxStyle.OkOnly, "Contacting CoreLine")
 	End Sub
 	
 	Public Sub mnuContents_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuContents.Click

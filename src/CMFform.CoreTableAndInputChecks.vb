@@ -108,8 +108,6 @@ Partial Public Class CMFform
     End Sub
 
     Public Sub AboutMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AboutMnu.Click
-        ' MsgBoxStyle.OkOnly shows a single button, so the only result MsgBox can return here is
-        ' MsgBoxResult.Ok.
-        Dim message As Object = MsgBox("Northwind Common Mode Inductor Design Software." & vbCr & vbCr & "Version CMF-4.0, 2009, JQD", MsgBoxStyle.OkOnly, "About Common Mode Inductor Design")
+        MsgBox("Northwind Common Mode Inductor Design Software." & vbCr & vbCr & "Version CMF-4.0, 2009, JQD", MsgBoxStyle.OkOnly, "About Common Mode Inductor Design")
     End Sub
 End Class

@@ -185,10 +185,6 @@ ErrHandler:
         ' CheckedChanged fires for the button being cleared as well, so only the newly checked
         ' button acts.
         If eventSender.Checked Then
-            Dim DesignMode As String
-            Dim TopicName As String
-            DesignMode = "Voltage"
-            TopicName = "Voltage"
             lblMainInput.Text = "Voltage (Vrms)"
             ToolTip1.SetToolTip(lblMainInput, "Line Input Voltage")
             ' The defaults of 117 and 10000 are filled in and recalculated only while intLoaded is
@@ -228,8 +224,6 @@ ErrHandler:
         End If
         If eventSender.Checked Then
             PermCount = 3
-            Dim PermBend As Object
-            PermBend = "W"
             ' Recalculation happens here only when the core list is hidden. When it is shown,
             ' cmdSelCore_Click below refreshes it instead.
             If intLoaded = 0 And lstCores.Visible = False Then

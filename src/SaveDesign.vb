@@ -26,15 +26,14 @@ Friend Class SaveDesign
         Dim ExtraInfo As String = ""
         Dim ColumnInfo As String = ""
         Dim StagesStatus As String = ""
-        Dim RawDataFileName_Renamed As String
         Dim StageCount As String = ""
         ' A failing step beeps and says so, and the form stays open for another name.
         On Error GoTo ErrorHandler
         If SelectFlag = FILEFLAG Then
-            CurrentFileName = CStr(File1.FileName)
+            CurrentFileName = File1.FileName
         End If
         If SelectFlag = TEXTFLAG Then
-            CurrentFileName = CStr(Text1.Text)
+            CurrentFileName = Text1.Text
             ' A FullPath that already holds text is used as the target path unchanged. From here
             ' on the error handler is off, so a failed write raises to the caller instead of
             ' beeping.
@@ -57,9 +56,8 @@ Friend Class SaveDesign
             Me.FullPath.Text = Me.Dir1.Path & "\" & CurrentFileName 'build on it
         End If
 WriteFile:
-        RawDataFileName_Renamed = Me.FullPath.Text
         'Print to the persistent save file here
-        FileOpen(1, RawDataFileName_Renamed, OpenMode.Output)
+        FileOpen(1, Me.FullPath.Text, OpenMode.Output)
         PrintLine(1, Me.DateBox.Text)
         PrintLine(1, Me.InfoBox.Text)
 
