@@ -25,7 +25,7 @@ Partial Public Class CMFform
 
 	Private Sub CalculateButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CalculateButton.Click
 		Dim FG As Object
-		Dim AITemp, Inml, AWGI As Object
+		Dim ALValue, TurnCount, wirelen As Object
 
 		Dim WordErr As Short
 		intPicked = 0
@@ -137,12 +137,12 @@ Partial Public Class CMFform
 
 		' Columns 5, 6 and 7 hold AL for F, J and W material, so they line up with PermCount 1–3.
 		AL.Text = CStr(Ferrite(PermCount + 4, CoreSize))
-		AITemp = Val(AL.Text) * Multer
+		ALValue = Val(AL.Text) * Multer
 		FAP.Text = CStr(Ferrite(10, CoreSize))
 
 		' For example, L=1 and AL=4000 give √250 = 15.8, which rounds to 16 turns.
-		Inml = System.Math.Sqrt((L / AITemp) * 1000000)
-		Inml = Int(Inml + 0.5)
+		TurnCount = System.Math.Sqrt((L / ALValue) * 1000000)
+		TurnCount = Int(TurnCount + 0.5)
 		' For example, I=2 and CD=500 give −4.31·ln(0.007556) ≈ 21.
 		AWG = CShort((-4.31 * System.Math.Log(1.889 * I / CD)))
 		AWG = CShort(Int(AWG + 0.5))
@@ -155,7 +155,7 @@ Partial Public Class CMFform
 
 		' Inductance is recomputed from the rounded turn count, so every later result reflects the
 		' actual winding.
-		L = CSng(((Multer * Val(AL.Text)) * (Inml * Inml)) / 1000000)
+		L = CSng(((Multer * Val(AL.Text)) * (TurnCount * TurnCount)) / 1000000)
 		F = CSng(Int(Z * 1000 / (6.28 * L) + 0.5))
 
 		If L < 1 Then
@@ -168,16 +168,16 @@ Partial Public Class CMFform
 		End If
 
 		Inductance.Text = VB6.Format(L, "##0.00")
-		Turns.Text = CStr(Inml)
+		Turns.Text = CStr(TurnCount)
 		WireSize.Text = CStr(AWG)
 
 		' Each extra stacked core adds half a turn length per turn. Resistance is taken before the
 		' metric scaling below, so it always uses the unconverted length.
-		AWGI = ((Ferrite(11, CoreSize) * Inml * (1 + 0.5 * (Multer - 1))) + 0.5) * 12
-		DCr = CSng(AWGI * (0.000008196 * System.Math.Exp(0.2319 * (AWG))))
+		wirelen = ((Ferrite(11, CoreSize) * TurnCount * (1 + 0.5 * (Multer - 1))) + 0.5) * 12
+		DCr = CSng(wirelen * (0.000008196 * System.Math.Exp(0.2319 * (AWG))))
 
-		If Metric.Checked = True Then AWGI = AWGI * 2.54
-		WireLength.Text = Str(AWGI)
+		If Metric.Checked = True Then wirelen = wirelen * 2.54
+		WireLength.Text = Str(wirelen)
 		DCres.Text = VB6.Format(DCr, "##0.0000") & " Ohm"
 		FreqOut = CStr(1000 * V / (6.28 * L * I))
 		' L was scaled by 1000 for µH display, so the frequency is scaled back to match.
@@ -239,7 +239,7 @@ Partial Public Class CMFform
 		DiffArea = CSng(Ferrite(9, CoreSize) * Multer)
 		DiffLength = CSng(Ferrite(8, CoreSize))
 
-		DiffL = CSng((1000 * Inml * Inml * 4 * 3.14 * DiffPerm * DiffArea * 0.000001) / DiffLength) '   in Millihenries
+		DiffL = CSng((1000 * TurnCount * TurnCount * 4 * 3.14 * DiffPerm * DiffArea * 0.000001) / DiffLength) '   in Millihenries
 		txtDiffL.Text = VB6.Format(DiffL, "###0.00")
 
 		'************************************************

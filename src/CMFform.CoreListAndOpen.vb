@@ -93,9 +93,9 @@ Partial Public Class CMFform
 
         ' L in mH and AL per turn squared scaled by 1e6. Example: L = 0.796, AL = 2000 gives
         ' sqrt(398), rounded to 20 turns.
-        Dim b As Object = Math.Sqrt(L / ALValue * 1000000) ' Base Turns
+        Dim TurnCount As Object = Math.Sqrt(L / ALValue * 1000000) ' Base Turns
 
-        b = VB.Int(b + 0.5)
+        TurnCount = VB.Int(TurnCount + 0.5)
 
         ' Example: I = 1, CD = 400 gives -4.31 * ln(0.00472) = 23.08, rounded to AWG 23.
         AWG = -4.31 * Math.Log(1.889 * I / CD)
@@ -117,7 +117,7 @@ Partial Public Class CMFform
 
         ' Move to thinner wire until the winding fits the core, and set intWire so the warning
         ' below is shown.
-        Do While WireDia > 1.30938 * CoreIDmin / (b + 3.14)    ' Check AWG
+        Do While WireDia > 1.30938 * CoreIDmin / (TurnCount + 3.14)    ' Check AWG
 
             intWire = 1
 
@@ -139,7 +139,7 @@ Partial Public Class CMFform
 
         ' Inductance is recomputed from the rounded turn count, so it can differ from the
         ' requested value.
-        L = Multer * Val(AL.Text) * (b * b) / 1000000
+        L = Multer * Val(AL.Text) * (TurnCount * TurnCount) / 1000000
 
 		' The cut-off frequency is taken from the rounded-turns inductance, before L may be
 		' rescaled to µH below.
@@ -158,14 +158,14 @@ Partial Public Class CMFform
 		Inductance.Text = VB6.Format(L, "##0.00")
 
 		
-		Turns.Text = CStr(b)
+		Turns.Text = CStr(TurnCount)
 
         WireSize.Text = CStr(AWG)
 
 		
 		Dim wirelen As Object
         ' With Multer at 1, the factor in brackets is 1.
-        wirelen = (Ferrite(11, CoreSize) * b * (1 + 1 / 2 * (Multer - 1)) + 0.5) * 12
+        wirelen = (Ferrite(11, CoreSize) * TurnCount * (1 + 1 / 2 * (Multer - 1)) + 0.5) * 12
 
         ' Resistance per unit length grows by e^0.2319, about 1.26, per gauge step.
         DCr = wirelen * (8.196 * (10 ^ -6) * Math.Exp(0.2319 * AWG))
@@ -260,7 +260,7 @@ Partial Public Class CMFform
 
         ' 4 * 3.14 stands for 4π in the permeability of free space, applied with the reduced
         ' differential-mode permeability.
-        DiffL = (1000 * b * b * 4 * 3.14 * DiffPerm * DiffArea * 0.000001 / DiffLength)
+        DiffL = (1000 * TurnCount * TurnCount * 4 * 3.14 * DiffPerm * DiffArea * 0.000001 / DiffLength)
 
 		
 		txtDiffL.Text = VB6.Format(DiffL, "###0.00")
@@ -425,9 +425,9 @@ Partial Public Class CMFform
 	End Sub
 	
 	Public Sub LoadMnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoadMnu.Click
-		Dim temp1 As String = ""
-		Dim temp2 As String = ""
-		Dim temp3 As String = ""
+		Dim MainValue As String = ""
+		Dim CurrentValue As String = ""
+		Dim SecondValue As String = ""
 		
 		' While intLoaded is 1, the option-button handlers do not recalculate or overwrite inputs
 		' as the saved values are applied. It is cleared on success, on Cancel and on error.
@@ -444,8 +444,8 @@ Partial Public Class CMFform
 		' Field order must match the saved file: mode, current density, material letter, main
 		' input, current, second input, Conv, core index.
 		FileOpen(2, cmnDialog1Open.FileName, OpenMode.Input)
-		Input(2, DesignMode_Renamed)
-		Select Case DesignMode_Renamed
+		Input(2, CalcBasis)
+		Select Case CalcBasis
 			Case "Voltage"
 				VoltageInput.Checked = True
 			Case "Inductance"
@@ -464,12 +464,12 @@ Partial Public Class CMFform
 			Case Else
 				Jmat.Checked = True
 		End Select
-		Input(2, temp1)
-		MainInput.Text = temp1
-		Input(2, temp2)
-		Current.Text = temp2
-		Input(2, temp3)
-		SecondInput.Text = temp3
+		Input(2, MainValue)
+		MainInput.Text = MainValue
+		Input(2, CurrentValue)
+		Current.Text = CurrentValue
+		Input(2, SecondValue)
+		SecondInput.Text = SecondValue
 		Input(2, Conv)
 		If Conv = 1 Then
 			English.Checked = True

@@ -40,85 +40,85 @@ Partial Public Class CMFform
     ''' hundredths of an inch, with rows 20 units apart.
     ''' </summary>
     Private Sub DocToPrint_PrintPage(ByVal Sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles DocToPrint.PrintPage
-        Dim Font8 As New Font("Arial", 10, FontStyle.Bold)
-        Dim Font9 As New Font("Arial", 10)
-        e.Graphics.DrawString("     Northwind Common Mode Filter Inductor Design   " & DateString, Font8, Brushes.Black, 120, 120)
+        Dim BoldFont As New Font("Arial", 10, FontStyle.Bold)
+        Dim PlainFont As New Font("Arial", 10)
+        e.Graphics.DrawString("     Northwind Common Mode Filter Inductor Design   " & DateString, BoldFont, Brushes.Black, 120, 120)
 
-        e.Graphics.DrawString("Input Parameters", Font8, Brushes.Black, 120, 160)
-        e.Graphics.DrawString("   Current:", Font9, Brushes.Black, 120, 180)
-        e.Graphics.DrawString(I & " Amps", Font9, Brushes.Black, 295, 180)
+        e.Graphics.DrawString("Input Parameters", BoldFont, Brushes.Black, 120, 160)
+        e.Graphics.DrawString("   Current:", PlainFont, Brushes.Black, 120, 180)
+        e.Graphics.DrawString(I & " Amps", PlainFont, Brushes.Black, 295, 180)
         ' PrintTopic chooses which input rows are printed, so the page matches the design mode.
         If PrintTopic = 3 Then
-            e.Graphics.DrawString("   Inductance:", Font9, Brushes.Black, 120, 200)
-            e.Graphics.DrawString(MainInput.Text & " mH", Font9, Brushes.Black, 295, 200)
+            e.Graphics.DrawString("   Inductance:", PlainFont, Brushes.Black, 120, 200)
+            e.Graphics.DrawString(MainInput.Text & " mH", PlainFont, Brushes.Black, 295, 200)
         Else
-            e.Graphics.DrawString("   Cutoff Frequency:", Font9, Brushes.Black, 120, 200)
-            e.Graphics.DrawString(FreqIn & " Hz", Font9, Brushes.Black, 295, 200)
+            e.Graphics.DrawString("   Cutoff Frequency:", PlainFont, Brushes.Black, 120, 200)
+            e.Graphics.DrawString(FreqIn & " Hz", PlainFont, Brushes.Black, 295, 200)
             If PrintTopic = 1 Then
-                e.Graphics.DrawString("   Voltage:", Font9, Brushes.Black, 120, 220)
-                e.Graphics.DrawString(V & " Volts", Font9, Brushes.Black, 295, 220)
+                e.Graphics.DrawString("   Voltage:", PlainFont, Brushes.Black, 120, 220)
+                e.Graphics.DrawString(V & " Volts", PlainFont, Brushes.Black, 295, 220)
             Else
-                e.Graphics.DrawString("   Impedance:", Font9, Brushes.Black, 120, 220)
-                e.Graphics.DrawString(Z & " Ohms", Font9, Brushes.Black, 295, 220)
+                e.Graphics.DrawString("   Impedance:", PlainFont, Brushes.Black, 120, 220)
+                e.Graphics.DrawString(Z & " Ohms", PlainFont, Brushes.Black, 295, 220)
             End If
         End If
-        e.Graphics.DrawString("   Permeability:", Font9, Brushes.Black, 120, 240)
-        e.Graphics.DrawString(CStr(Perm), Font9, Brushes.Black, 295, 240)
-        e.Graphics.DrawString("   Current Density:", Font9, Brushes.Black, 120, 260)
-        e.Graphics.DrawString(CD & " A/sq cm", Font9, Brushes.Black, 295, 260)
+        e.Graphics.DrawString("   Permeability:", PlainFont, Brushes.Black, 120, 240)
+        e.Graphics.DrawString(CStr(Perm), PlainFont, Brushes.Black, 295, 240)
+        e.Graphics.DrawString("   Current Density:", PlainFont, Brushes.Black, 120, 260)
+        e.Graphics.DrawString(CD & " A/sq cm", PlainFont, Brushes.Black, 295, 260)
 
-        e.Graphics.DrawString("Program Output Parameters", Font8, Brushes.Black, 120, 300)
-        e.Graphics.DrawString("   Core Number:", Font9, Brushes.Black, 120, 320)
-        e.Graphics.DrawString(txtPN.Text, Font9, Brushes.Black, 295, 320)
+        e.Graphics.DrawString("Program Output Parameters", BoldFont, Brushes.Black, 120, 300)
+        e.Graphics.DrawString("   Core Number:", PlainFont, Brushes.Black, 120, 320)
+        e.Graphics.DrawString(txtPN.Text, PlainFont, Brushes.Black, 295, 320)
         ' The header row is left off when no header exists, which leaves a gap at that position.
         If txtHeader.Text <> "None Available" Then
-            e.Graphics.DrawString("   Header Number:", Font9, Brushes.Black, 120, 340)
-            e.Graphics.DrawString(txtHeader.Text, Font9, Brushes.Black, 295, 340)
+            e.Graphics.DrawString("   Header Number:", PlainFont, Brushes.Black, 120, 340)
+            e.Graphics.DrawString(txtHeader.Text, PlainFont, Brushes.Black, 295, 340)
         End If
-        e.Graphics.DrawString("   Filter Inductance:", Font9, Brushes.Black, 120, 360)
+        e.Graphics.DrawString("   Filter Inductance:", PlainFont, Brushes.Black, 120, 360)
         ' The unit depends on an exact match with the label text. Any other label text prints uH.
         If IndLabel.Text = "Inductance (mH)" Then
-            e.Graphics.DrawString(L & " mH", Font9, Brushes.Black, 295, 360)
+            e.Graphics.DrawString(L & " mH", PlainFont, Brushes.Black, 295, 360)
         Else
-            e.Graphics.DrawString(L & " uH", Font9, Brushes.Black, 295, 360)
+            e.Graphics.DrawString(L & " uH", PlainFont, Brushes.Black, 295, 360)
         End If
-        e.Graphics.DrawString("   Cutoff Frequency:", Font9, Brushes.Black, 120, 380)
+        e.Graphics.DrawString("   Cutoff Frequency:", PlainFont, Brushes.Black, 120, 380)
         ' FreqOut is rounded to whole hertz, so 1234.6 prints as 1235.
-        e.Graphics.DrawString(VB6.Format(FreqOut, "#######") & " Hz", Font9, Brushes.Black, 295, 380)
-        e.Graphics.DrawString("   Req'd Area Product:", Font9, Brushes.Black, 120, 400)
-        e.Graphics.DrawString(AreaProduct.Text & " cm4", Font9, Brushes.Black, 295, 400)
-        e.Graphics.DrawString("   Turns per Side:", Font9, Brushes.Black, 120, 420)
-        e.Graphics.DrawString(Turns.Text, Font9, Brushes.Black, 295, 420)
-        e.Graphics.DrawString("   Wire Size (AWG):", Font9, Brushes.Black, 120, 440)
-        e.Graphics.DrawString(WireSize.Text, Font9, Brushes.Black, 295, 440)
-        e.Graphics.DrawString("   Wire Length:", Font9, Brushes.Black, 120, 460)
-        e.Graphics.DrawString(WireLength.Text, Font9, Brushes.Black, 295, 460)
-        e.Graphics.DrawString("   DC Resistance:", Font9, Brushes.Black, 120, 480)
-        e.Graphics.DrawString(DCres.Text, Font9, Brushes.Black, 295, 480)
-        e.Graphics.DrawString("   Temperature Rise:", Font9, Brushes.Black, 120, 500)
-        e.Graphics.DrawString(txtTrise.Text & "degrees C", Font9, Brushes.Black, 295, 500)
-        e.Graphics.DrawString("   Est. Differential Ind.:", Font9, Brushes.Black, 120, 520)
-        e.Graphics.DrawString(txtDiffL.Text & "uH", Font9, Brushes.Black, 295, 520)
-        e.Graphics.DrawString("   Wound OD:", Font9, Brushes.Black, 120, 540)
-        e.Graphics.DrawString(txtWoundOD.Text, Font9, Brushes.Black, 295, 540)
-        e.Graphics.DrawString("   Wound ID:", Font9, Brushes.Black, 120, 560)
-        e.Graphics.DrawString(txtWoundID.Text, Font9, Brushes.Black, 295, 560)
-        e.Graphics.DrawString("   Wound Ht:", Font9, Brushes.Black, 120, 580)
-        e.Graphics.DrawString(txtWoundHt.Text, Font9, Brushes.Black, 295, 580)
+        e.Graphics.DrawString(VB6.Format(FreqOut, "#######") & " Hz", PlainFont, Brushes.Black, 295, 380)
+        e.Graphics.DrawString("   Req'd Area Product:", PlainFont, Brushes.Black, 120, 400)
+        e.Graphics.DrawString(AreaProduct.Text & " cm4", PlainFont, Brushes.Black, 295, 400)
+        e.Graphics.DrawString("   Turns per Side:", PlainFont, Brushes.Black, 120, 420)
+        e.Graphics.DrawString(Turns.Text, PlainFont, Brushes.Black, 295, 420)
+        e.Graphics.DrawString("   Wire Size (AWG):", PlainFont, Brushes.Black, 120, 440)
+        e.Graphics.DrawString(WireSize.Text, PlainFont, Brushes.Black, 295, 440)
+        e.Graphics.DrawString("   Wire Length:", PlainFont, Brushes.Black, 120, 460)
+        e.Graphics.DrawString(WireLength.Text, PlainFont, Brushes.Black, 295, 460)
+        e.Graphics.DrawString("   DC Resistance:", PlainFont, Brushes.Black, 120, 480)
+        e.Graphics.DrawString(DCres.Text, PlainFont, Brushes.Black, 295, 480)
+        e.Graphics.DrawString("   Temperature Rise:", PlainFont, Brushes.Black, 120, 500)
+        e.Graphics.DrawString(txtTrise.Text & "degrees C", PlainFont, Brushes.Black, 295, 500)
+        e.Graphics.DrawString("   Est. Differential Ind.:", PlainFont, Brushes.Black, 120, 520)
+        e.Graphics.DrawString(txtDiffL.Text & "uH", PlainFont, Brushes.Black, 295, 520)
+        e.Graphics.DrawString("   Wound OD:", PlainFont, Brushes.Black, 120, 540)
+        e.Graphics.DrawString(txtWoundOD.Text, PlainFont, Brushes.Black, 295, 540)
+        e.Graphics.DrawString("   Wound ID:", PlainFont, Brushes.Black, 120, 560)
+        e.Graphics.DrawString(txtWoundID.Text, PlainFont, Brushes.Black, 295, 560)
+        e.Graphics.DrawString("   Wound Ht:", PlainFont, Brushes.Black, 120, 580)
+        e.Graphics.DrawString(txtWoundHt.Text, PlainFont, Brushes.Black, 295, 580)
 
-        e.Graphics.DrawString("Selected Core Parameters", Font8, Brushes.Black, 120, 620)
-        e.Graphics.DrawString("   Outside Diameter:", Font9, Brushes.Black, 120, 640)
-        e.Graphics.DrawString(OD.Text, Font9, Brushes.Black, 295, 640)
-        e.Graphics.DrawString("   Inside Diameter:", Font9, Brushes.Black, 120, 660)
-        e.Graphics.DrawString(ID.Text, Font9, Brushes.Black, 295, 660)
-        e.Graphics.DrawString("   Core Height:", Font9, Brushes.Black, 120, 680)
-        e.Graphics.DrawString(HT.Text, Font9, Brushes.Black, 295, 680)
-        e.Graphics.DrawString("   AL Value of Core:", Font9, Brushes.Black, 120, 700)
-        e.Graphics.DrawString(AL.Text & " mh/1000 turns", Font9, Brushes.Black, 295, 700)
-        e.Graphics.DrawString("   Core Area Product:", Font9, Brushes.Black, 120, 720)
-        e.Graphics.DrawString(FAP.Text & " cm4", Font9, Brushes.Black, 295, 720)
-        Font8.Dispose()
-        Font9.Dispose()
+        e.Graphics.DrawString("Selected Core Parameters", BoldFont, Brushes.Black, 120, 620)
+        e.Graphics.DrawString("   Outside Diameter:", PlainFont, Brushes.Black, 120, 640)
+        e.Graphics.DrawString(OD.Text, PlainFont, Brushes.Black, 295, 640)
+        e.Graphics.DrawString("   Inside Diameter:", PlainFont, Brushes.Black, 120, 660)
+        e.Graphics.DrawString(ID.Text, PlainFont, Brushes.Black, 295, 660)
+        e.Graphics.DrawString("   Core Height:", PlainFont, Brushes.Black, 120, 680)
+        e.Graphics.DrawString(HT.Text, PlainFont, Brushes.Black, 295, 680)
+        e.Graphics.DrawString("   AL Value of Core:", PlainFont, Brushes.Black, 120, 700)
+        e.Graphics.DrawString(AL.Text & " mh/1000 turns", PlainFont, Brushes.Black, 295, 700)
+        e.Graphics.DrawString("   Core Area Product:", PlainFont, Brushes.Black, 120, 720)
+        e.Graphics.DrawString(FAP.Text & " cm4", PlainFont, Brushes.Black, 295, 720)
+        BoldFont.Dispose()
+        PlainFont.Dispose()
     End Sub
     Public Sub PrintButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
         Dim PrintDialogPrinter As New PrintDialog
@@ -147,15 +147,15 @@ Partial Public Class CMFform
         'provides only one name for the common dialog.
         FileOpen(2, cmnDialog1Open.FileName, OpenMode.Output)
         'allows the program to open a file for WRITING.
-        If InductanceInput.Checked = True Then DesignMode_Renamed = "Inductance"
-        If VoltageInput.Checked = True Then DesignMode_Renamed = "Voltage"
+        If InductanceInput.Checked = True Then CalcBasis = "Inductance"
+        If VoltageInput.Checked = True Then CalcBasis = "Voltage"
         ' Impedance is the fallback whenever neither radio button is checked, so the saved mode is
         ' never left empty.
-        If VoltageInput.Checked = False And InductanceInput.Checked = False Then DesignMode_Renamed = "Impedance"
+        If VoltageInput.Checked = False And InductanceInput.Checked = False Then CalcBasis = "Impedance"
         ' These lines set the file layout, one value per line in this order: mode, CD, PermLet,
         ' the three input boxes, Conv, intPicked. Adding, removing or reordering a line changes
         ' what each line of every saved file means.
-        WriteLine(2, DesignMode_Renamed)
+        WriteLine(2, CalcBasis)
         WriteLine(2, CD)
         WriteLine(2, PermLet)
         WriteLine(2, MainInput.Text)

@@ -38,10 +38,10 @@ Imports Microsoft.VisualBasic
 	Private CDval As Short
 	Private PermLet As String
 	''' <summary>
-	''' The suffix keeps this field from hiding the DesignMode property that the form inherits from
-	''' Component, which means something else.
+	''' What the design is calculated from, as a saved design names it: Voltage, Inductance or
+	''' Impedance.
 	''' </summary>
-	Private DesignMode_Renamed As String
+	Private CalcBasis As String
 	Private intLoaded As Short
 
 	Private Conv As Single
