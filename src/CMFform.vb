@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports VS = Microsoft.VisualBasic.PowerPacks.Vs
-
 Imports Microsoft.VisualBasic
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Public Class CMFform
 	Inherits System.Windows.Forms.Form
